@@ -1,0 +1,37 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class StartupTests
+    Inherits UiTest
+
+    <Fact>
+    Public Sub ProgramStartShowsMainWindowWithDefaultFolder()
+        Dim Window As ActiveKeyring.FormStartup = Main
+        Dim Title As String = "", Folders As String = ""
+        AddHandler Window.Shown, Sub()
+                                     Title = Window.Text
+                                     Folders = String.Join(",", Window.TreeView.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text))
+                                     Window.BeginInvoke(New MethodInvoker(AddressOf Window.Close))
+                                 End Sub
+        Answer(Click("ButtonCancel"))
+
+        Call New MyApplication().Run(New String() {})
+
+        Assert.Equal({"Registration"}, Seen)
+        Assert.Equal("Active Keyring", Title)
+        Assert.Equal("Passwords", Folders)
+    End Sub
+
+    <Fact>
+    Public Sub PreferencesAreKeptAfterRestart()
+        Start(Sub(Dialog)
+                  Dim Options As ActiveKeyring.FormOptions = Dialog
+                  Options.NumericClearClipboardTime.Value = 45
+                  Options.ButtonOK.PerformClick()
+              End Sub)
+        Main.OptionsToolStripMenuItem.PerformClick()
+
+        MySettings.Default.Reload()
+        Assert.Equal(45, MySettings.Default.TimerInterval)
+        Assert.Equal(45000, Main.Timer1.Interval)
+    End Sub
+End Class

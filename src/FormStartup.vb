@@ -345,8 +345,8 @@ Public Class FormStartup
         'Sets node to collapsed in datatable
         Dim rowselect() As Data.DataRow
         rowselect = DS.Tables("Folders").Select("IDFolder = " & e.Node.Tag)
-        ' Each folder node's Tag must match an IDFolder row, or rowselect(0) throws.
-        rowselect(0).Item("Expanded") = e.Node.IsExpanded
+        ' A folder that Delete Folder removes is collapsed (under Mono) after its row is gone.
+        If rowselect.Length > 0 Then rowselect(0).Item("Expanded") = e.Node.IsExpanded
 
     End Sub
 

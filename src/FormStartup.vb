@@ -39,6 +39,13 @@ Public Class FormStartup
 
     End Sub
 
+    Private Sub MenuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuExit.Click
+
+        ' Closing the form runs FormClosing's save question and autosave.
+        Me.Close()
+
+    End Sub
+
     Private Sub ButtonNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNewItem.Click
 
         ' Toolbar buttons forward to the menu items so each action has one handler. PerformClick

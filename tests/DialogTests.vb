@@ -1,0 +1,98 @@
+Public Class DialogTests
+    Inherits UiTest
+
+    <Fact>
+    Public Sub SetFilePasswordIsUsedBySaveAs()
+        Start(TypePassword("pw"))
+        Main.MenuSetPassword.PerformClick()
+        AddEntry("Mail", "joe", "secret")
+        PickFile(Main.SaveFileDialog, "list.xml")
+        Main.MenuSaveAs.PerformClick()
+
+        Assert.Equal({"Registration", "File Password", "New Entry", "Save As"}, Seen)
+        Assert.True(File.Exists(Path.Combine(Folder, "list.xml")))
+        Assert.False(Main.MenuSaveAs.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAsAsksPasswordTwiceAndCancelLeavesListUnsaved()
+        Start()
+        AddEntry("Mail", "joe", "secret")
+        PickFile(Main.SaveFileDialog, "list.xml", TypePassword("pw", "typo"), Press(DialogResult.OK), Click("ButtonCancel"))
+        Main.MenuSaveAs.PerformClick()
+
+        Assert.Equal({"Registration", "New Entry", "Save As", "File Password", "Passwords Differ", "File Password", "Operation Canceled"}, Seen)
+        Assert.False(File.Exists(Path.Combine(Folder, "list.xml")))
+        Assert.Equal("", ActiveKeyring.sFileLocation)
+    End Sub
+
+    <Fact>
+    Public Sub ForgetFilePasswordMakesTheNextSaveAsk()
+        Start()
+        AddEntry("Mail", "joe", "secret")
+        PickFile(Main.SaveFileDialog, "list.xml", TypePassword("pw"))
+        Main.MenuSaveAs.PerformClick()
+        Main.MenuClearPassword.PerformClick()
+        Dim Offered As String = Nothing
+        AddEntry("Bank", "ann", "other", Sub(Dialog)
+                                             Offered = CType(Dialog, ActiveKeyring.FormPasswordInputTwice).PasswordTextBox.Text
+                                             TypePassword("new")(Dialog)
+                                         End Sub)
+
+        Assert.Equal("", Offered)
+        Assert.Equal("File Password", Seen.Last())
+        Assert.Equal("new", ActiveKeyring.sPassword)
+        ActiveKeyring.sPassword = ""
+        PickFile(Main.OpenFileDialog, "list.xml", TypePassword("new"))
+        Main.MenuOpen.PerformClick()
+        Assert.Equal(2, ActiveKeyring.DS.Tables("PasswordSets").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsProductNameAndVersion()
+        Dim Product As String = "", Version As String = ""
+        Start(Sub(Dialog)
+                  Dim About As ActiveKeyring.AboutBox = Dialog
+                  Product = About.LabelProductName.Text
+                  Version = About.LabelVersion.Text
+                  About.OKButton.PerformClick()
+              End Sub)
+        Main.AboutToolStripMenuItem.PerformClick()
+
+        Assert.Equal("About Active Keyring", Seen.Last())
+        Assert.Equal("Active Keyring", Product)
+        Assert.Equal("Version 1.0.0.0", Version)
+    End Sub
+
+    <Fact>
+    Public Sub RegistrationRefusesEmptyFieldsAndMadeUpKeys()
+        Dim Register = Function(Name As String, Key As String) _
+            Sub(Dialog As Form)
+                Dim Registration As ActiveKeyring.FormRegistration = Dialog
+                Registration.TextName.Text = Name
+                Registration.TextKey.Text = Key
+                Registration.ButtonRegister.PerformClick()
+            End Sub
+        Answer(Register("Joe", ""), Press(DialogResult.OK), Register("Joe", "made-up"), Press(DialogResult.OK),
+               Register("Joe", Convert.ToBase64String(New Byte(255) {})), Press(DialogResult.OK), Click("ButtonCancel"))
+        Main.Show()
+
+        Assert.Equal({"Registration", "Registration Incomplete", "Registration", "Invalid Key", "Registration", "Invalid Key", "Registration"}, Seen)
+        MySettings.Default.Reload()
+        Assert.Equal("Joe", MySettings.Default.RegistrationName)
+        Assert.False(ActiveKeyring.ValidateRegistration())
+        Assert.True(Main.Visible)
+        Assert.Equal("Passwords", Main.TreeView.Nodes(0).Text)
+    End Sub
+
+    <Fact>
+    Public Sub ExitWithUnsavedEntriesAsksToSave()
+        Start()
+        AddEntry("Mail", "joe", "secret")
+        Answer(Press(DialogResult.No))
+        Main.MenuExit.PerformClick()
+
+        Assert.Equal("Save File?", Seen.Last())
+        Assert.False(Main.Visible)
+    End Sub
+End Class

@@ -100,9 +100,21 @@ Public MustInherit Class UiTest
                                              End Sub))
     End Sub
 
+    ' Every form of the test is disposed with the forms it owns (message boxes, file dialogs):
+    ' Mono fails when its finalizer disposes a form that still has an owner.
+    Private Shared Sub DisposeWithOwned(ByVal Owner As Form)
+        For Each Owned As Form In Owner.OwnedForms
+            DisposeWithOwned(Owned)
+        Next
+        Owner.Dispose()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Ticker.Dispose()
-        Main.Dispose()
+        For Each Field As FieldInfo In MyProject.Forms.GetType().GetFields()
+            Dim Instance As Form = Field.GetValue(MyProject.Forms)
+            If Instance IsNot Nothing Then DisposeWithOwned(Instance)
+        Next
         Directory.Delete(Folder, True)
     End Sub
 End Class

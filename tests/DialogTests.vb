@@ -29,9 +29,7 @@ Public Class DialogTests
     <Fact>
     Public Sub ForgetFilePasswordMakesTheNextSaveAsk()
         Start()
-        AddEntry("Mail", "joe", "secret")
-        PickFile(Main.SaveFileDialog, "list.xml", TypePassword("pw"))
-        Main.MenuSaveAs.PerformClick()
+        SaveMailList("pw")
         Main.MenuClearPassword.PerformClick()
         Dim Offered As String = Nothing
         AddEntry("Bank", "ann", "other", Sub(Dialog)

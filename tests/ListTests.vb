@@ -121,9 +121,7 @@ Public Class ListTests
     <Fact>
     Public Sub SavedListOpensAgainWithItsPasswordAndHidesSecrets()
         Start()
-        AddEntry("Mail", "joe", "secret")
-        PickFile(Main.SaveFileDialog, "list.xml", TypePassword("pw"))
-        Main.MenuSaveAs.PerformClick()
+        SaveMailList("pw")
         Dim Saved As String = File.ReadAllText(Path.Combine(Folder, "list.xml"))
         Assert.Contains("Mail", Saved)
         Assert.DoesNotContain("joe", Saved)
@@ -149,9 +147,7 @@ Public Class ListTests
     <Fact>
     Public Sub WrongPasswordOpensNoList()
         Start()
-        AddEntry("Mail", "joe", "secret")
-        PickFile(Main.SaveFileDialog, "list.xml", TypePassword("pw"))
-        Main.MenuSaveAs.PerformClick()
+        SaveMailList("pw")
 
         ActiveKeyring.sPassword = ""
         PickFile(Main.OpenFileDialog, "list.xml", TypePassword("wrong"), Press(DialogResult.OK))
@@ -195,9 +191,7 @@ Public Class ListTests
     <Fact>
     Public Sub StartupFileOpensAtStartAndRemembersItsPassword()
         Start()
-        AddEntry("Mail", "joe", "secret")
-        PickFile(Main.SaveFileDialog, "list.xml", TypePassword("pw"))
-        Main.MenuSaveAs.PerformClick()
+        SaveMailList("pw")
         Answer(Sub(Dialog)
                    Dim Options As ActiveKeyring.FormOptions = Dialog
                    Options.ButtonUseCurrent.PerformClick()

@@ -75,6 +75,13 @@ Public MustInherit Class UiTest
         Main.MenuNewEntry.PerformClick()
     End Sub
 
+    ' Adds the entry Mail (joe, secret) and saves the list as list.xml with the password.
+    Protected Sub SaveMailList(ByVal Password As String)
+        AddEntry("Mail", "joe", "secret")
+        PickFile(Main.SaveFileDialog, "list.xml", TypePassword(Password))
+        Main.MenuSaveAs.PerformClick()
+    End Sub
+
     ' Picks a file in the next file dialog, then answers what follows.
     Protected Sub PickFile(ByVal Dialog As FileDialog, ByVal Name As String, ParamArray Answers() As Action(Of Form))
         Dialog.FileName = Path.Combine(Folder, Name)

@@ -9,6 +9,8 @@ Public MustInherit Class UiTest
     Private ReadOnly Replies As New Queue(Of Action(Of Form))
     Private WithEvents Ticker As New Timer With {.Interval = 50}
     Private Answering As Form
+    ' A new folder for the files that the test saves.
+    Protected ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
 
     Protected Sub New()
         MySettings.Default.Reset()
@@ -53,8 +55,6 @@ Public MustInherit Class UiTest
                    Input.ButtonOK.PerformClick()
                End Sub
     End Function
-
-    Protected ReadOnly Folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
 
     ' Fills in the entry dialog as a user would and accepts it.
     Protected Shared Function FillEntry(ByVal Description As String, ByVal Username As String, ByVal Password As String, Optional ByVal CopyPassword As Boolean = False) As Action(Of Form)

@@ -186,7 +186,7 @@ Public Class FormStartup
         My.Settings.Password = ""
 
         FormPasswordInputTwice.PasswordTextBox.Clear()
-        FormPasswordInputTwice.PasswordTextBox.Clear()
+        FormPasswordInputTwice.PasswordRepeatTextBox.Clear()
 
     End Sub
 

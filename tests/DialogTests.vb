@@ -33,7 +33,8 @@ Public Class DialogTests
         Main.MenuClearPassword.PerformClick()
         Dim Offered As String = Nothing
         AddEntry("Bank", "ann", "other", Sub(Dialog)
-                                             Offered = CType(Dialog, ActiveKeyring.FormPasswordInputTwice).PasswordTextBox.Text
+                                             Dim Input As ActiveKeyring.FormPasswordInputTwice = Dialog
+                                             Offered = Input.PasswordTextBox.Text & Input.PasswordRepeatTextBox.Text
                                              TypePassword("new")(Dialog)
                                          End Sub)
 

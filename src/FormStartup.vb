@@ -480,7 +480,7 @@ Public Class FormStartup
 
     Private Sub FormStartup_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
-        If Me.WindowState = FormWindowState.Minimized AndAlso My.Settings.MinimizeToTray Then
+        If Me.WindowState = FormWindowState.Minimized AndAlso My.Settings.MinimizeToTray AndAlso Not Me.NotifyIcon.Visible Then
             Me.NotifyIcon.Visible = True
             Me.Hide()
         End If

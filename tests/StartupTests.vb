@@ -34,4 +34,18 @@ Public Class StartupTests
         Assert.Equal(45, MySettings.Default.TimerInterval)
         Assert.Equal(45000, Main.Timer1.Interval)
     End Sub
+
+    <Fact>
+    Public Sub MinimizeToTrayHidesTheWindowUntilTheTrayIconIsDoubleClicked()
+        MySettings.Default.MinimizeToTray = True
+        Start()
+        Main.WindowState = FormWindowState.Minimized
+        Application.DoEvents()
+        Assert.False(Main.Visible)
+        Assert.True(Main.NotifyIcon.Visible)
+
+        Main.GetType().GetMethod("NotifyIcon_MouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Main, {Main.NotifyIcon, Nothing})
+        Assert.True(Main.Visible)
+        Assert.False(Main.NotifyIcon.Visible)
+    End Sub
 End Class

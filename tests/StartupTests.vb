@@ -40,7 +40,12 @@ Public Class StartupTests
         MySettings.Default.MinimizeToTray = True
         Start()
         Main.WindowState = FormWindowState.Minimized
-        Application.DoEvents()
+        ' The window manager iconifies the window a moment later
+        For Wait As Integer = 1 To 50
+            Application.DoEvents()
+            If Not Main.Visible Then Exit For
+            Threading.Thread.Sleep(20)
+        Next
         Assert.False(Main.Visible)
         Assert.True(Main.NotifyIcon.Visible)
 

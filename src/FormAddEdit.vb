@@ -46,12 +46,12 @@ Public Class FormAddEdit
         ' and copied.
         If CheckBoxClipboardUsername.Checked Then
             ClipboardValue = "username"
-            Clipboard.SetText(TextUsername.Text)
+            If TextUsername.Text > "" Then Clipboard.SetText(TextUsername.Text)
         End If
 
         If CheckBoxClipboardPassword.Checked Then
             ClipboardValue = "password"
-            Clipboard.SetText(TextPassword.Text)
+            If TextPassword.Text > "" Then Clipboard.SetText(TextPassword.Text)
         End If
 
 
@@ -154,7 +154,7 @@ Public Class FormAddEdit
     End Sub
 
     Private Sub ButtonBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBrowse.Click
-        OpenFileDialog.ShowDialog()
+        If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Only a non-empty FileName replaces the site text.
         If OpenFileDialog.FileName > "" Then

@@ -54,7 +54,7 @@ Public Class FormAutoLogin
                 Next
             Else
                 ' Drops the leading "?", e.g. "?user=a&pw=b" becomes "user=a&pw=b".
-                sPost = e.Url.Query.ToString.Substring(1, e.Url.Query.Length - 1)
+                sPost = Mid(e.Url.Query, 2)
                 MsgBox("Your login information has been collected.  I will now attempt to log you into the site...", MsgBoxStyle.Information, "Auto Login Information Collected")
                 bLoginForm = False
                 AutoLoginTest()

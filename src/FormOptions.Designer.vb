@@ -137,6 +137,7 @@ Partial Class FormOptions
         Me.NumericClearClipboardTime.BackColor = System.Drawing.SystemColors.Window
         Me.NumericClearClipboardTime.Location = New System.Drawing.Point(371, 18)
         Me.NumericClearClipboardTime.Maximum = New Decimal(New Integer() {300, 0, 0, 0})
+        Me.NumericClearClipboardTime.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.NumericClearClipboardTime.Name = "NumericClearClipboardTime"
         Me.NumericClearClipboardTime.ReadOnly = True
         Me.NumericClearClipboardTime.Size = New System.Drawing.Size(39, 20)

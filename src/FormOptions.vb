@@ -54,6 +54,7 @@ Public Class FormOptions
 
                     If Result = "" Then
                         MsgBox("File not saved - password empty", MsgBoxStyle.Information, "Operation Canceled")
+                        CheckRememberPassword.Checked = False
                         Exit Sub
                     End If
 
@@ -96,7 +97,7 @@ Public Class FormOptions
     End Sub
 
     Private Sub ButtonBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBrowse.Click
-        OpenFileDialog.ShowDialog()
+        If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenFileDialog.FileName.Length > 0 Then TextLoadFile.Text = OpenFileDialog.FileName
     End Sub
 

@@ -1,15 +1,15 @@
 Public Class FormStartup
 
     Private Sub MenuOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpen.Click
-        OpenFileDialog.ShowDialog()
-        ' Only a non-empty FileName leads to OpenFile; the dialog's return value is not checked.
+        If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ' Only a non-empty FileName leads to OpenFile.
         If OpenFileDialog.FileName.Length > 0 Then OpenFile(OpenFileDialog.FileName.ToString)
 
     End Sub
 
     Private Sub MenuSaveAs_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuSaveAs.Click
 
-        SaveFileDialog.ShowDialog()
+        If SaveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If SaveFileDialog.FileName.Length > 0 Then
             ' A password is asked for only when none is held in sPassword. An empty result cancels
             ' the save and leaves sPassword unchanged.
@@ -26,10 +26,13 @@ Public Class FormStartup
             End If
 
             ' FieldEncrypt(True) runs just before the write and FieldEncrypt(False) just after, so
-            ' the in-memory rows go back to their prior form once the file is written.
+            ' the in-memory rows go back to their prior form, whether or not the file was written.
             FieldEncrypt(True)
-            DS.WriteXml(SaveFileDialog.FileName)
-            FieldEncrypt(False)
+            Try
+                DS.WriteXml(SaveFileDialog.FileName)
+            Finally
+                FieldEncrypt(False)
+            End Try
 
             ' The file location is recorded only after WriteXml has returned.
             sFileLocation = SaveFileDialog.FileName
@@ -214,7 +217,7 @@ Public Class FormStartup
 
         ' The location is stored even when RememberLocation is off; Load applies it only when the
         ' option is set.
-        My.Settings.Location = Me.Location
+        My.Settings.Location = If(Me.WindowState = FormWindowState.Normal, Me.Location, Me.RestoreBounds.Location)
         My.Settings.Save()
 
     End Sub
@@ -415,6 +418,7 @@ Public Class FormStartup
             EditDeleteToggle(True)
         Else
             EditDeleteToggle(False)
+            ButtonAutoLogin.Visible = False
             Exit Sub
         End If
 
@@ -488,7 +492,7 @@ Public Class FormStartup
     End Sub
 
     Private Sub MenuExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuExport.Click
-        SaveFileDialog.ShowDialog()
+        If SaveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' The DataSet is written as it is, without the FieldEncrypt calls used by Save As.
         If SaveFileDialog.FileName > "" Then DS.WriteXml(SaveFileDialog.FileName)
 
@@ -518,7 +522,7 @@ Public Class FormStartup
     Private Sub DeleteFolderToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteFolderToolStripMenuItem.Click
 
         ' Only folder nodes can be deleted from here.
-        If TreeView.SelectedNode.Level <> 0 Then Exit Sub
+        If TreeView.SelectedNode Is Nothing OrElse TreeView.SelectedNode.Level <> 0 Then Exit Sub
 
         Dim Response As MsgBoxResult = MsgBox("Are you sure that you want to delete this folder?  All password lists in it will be lost", MsgBoxStyle.YesNo, "Delete Entry")
         If Response = MsgBoxResult.Yes Then
@@ -558,7 +562,7 @@ Public Class FormStartup
 
     Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
 
-        OpenFileDialog.ShowDialog()
+        If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenFileDialog.FileName.Length > 0 Then
             Dim filename As String = OpenFileDialog.FileName.ToString
             If filename.Length = 0 Then Exit Sub
@@ -599,7 +603,7 @@ Public Class FormStartup
 
         Dim encoding As System.Text.ASCIIEncoding = New System.Text.ASCIIEncoding()
         Dim PostEncoded() As Byte = encoding.GetBytes(AutoLoginPostData)
-        Dim Target As String = AutoLoginURL.Substring(10, 5)
+        Dim Target As String = Mid(AutoLoginURL, 11, 5)
 
         'Perform messy web browser controls
         Dim Headers As String = "Content-Type: application/x-www-form-urlencoded" & ControlChars.CrLf & "Method: POST /posttest.php HTTP/1.1" & ControlChars.CrLf

@@ -122,8 +122,11 @@ Module ModuleMain
         End If
 
         FieldEncrypt(True)
-        DS.WriteXml(sFileLocation)
-        FieldEncrypt(False)
+        Try
+            DS.WriteXml(sFileLocation)
+        Finally
+            FieldEncrypt(False)
+        End Try
 
     End Sub
 

@@ -27,6 +27,56 @@ Public Class DialogTests
     End Sub
 
     <Fact>
+    Public Sub FailedSaveLeavesTheEntriesReadable()
+        Start()
+        AddEntry("Mail", "joe", "secret")
+        Dim Usernames = Function() String.Join(",", ActiveKeyring.DS.Tables("PasswordSets").Select().Select(Function(Row) Row("Username")))
+        ' A folder stands where the list is to be written
+        Directory.CreateDirectory(Path.Combine(Folder, "list.xml"))
+        PickFile(Main.SaveFileDialog, "list.xml", TypePassword("pw"))
+        Assert.Throws(Of UnauthorizedAccessException)(Sub() Main.MenuSaveAs.PerformClick())
+        Assert.Equal("joe", Usernames())
+
+        ' The same when an added entry is saved to the list's file
+        PickFile(Main.SaveFileDialog, "other.xml")
+        Main.MenuSaveAs.PerformClick()
+        File.Delete(Path.Combine(Folder, "other.xml"))
+        Directory.CreateDirectory(Path.Combine(Folder, "other.xml"))
+        AddEntry("Bank", "ann", "other")
+        Assert.Equal("joe,ann", Usernames())
+    End Sub
+
+    <Fact>
+    Public Sub AutoLoginCapturesTheSecondSubmitAndLogsInToShortAddresses()
+        Start()
+        Using Setup As New ActiveKeyring.FormAutoLogin With {.sAction = "http://localhost/login"}
+            Dim Submit = Sub(Url As String)
+                             Setup.bLoginForm = True
+                             Setup.GetType().GetMethod("WB_Navigating", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Setup, {Setup.WB, New WebBrowserNavigatingEventArgs(New Uri(Url), "")})
+                         End Sub
+            Submit("http://localhost/login?user=joe&pw=secret")
+            Assert.Equal("user=joe&pw=secret", Setup.sPost)
+            Submit("http://localhost/login")
+            Assert.Equal("", Setup.sPost)
+        End Using
+
+        Answer(Sub(Dialog)
+                   Dim Entry As ActiveKeyring.FormAddEdit = Dialog
+                   Entry.TextDescription.Text = "Mail"
+                   Entry.CheckBoxAutoLogin.Checked = True
+                   Entry.TextBoxAutoLoginURL.Text = "http://a.b/"
+                   Entry.ButtonOK.PerformClick()
+               End Sub)
+        Main.MenuNewEntry.PerformClick()
+        Main.ButtonAutoLogin.PerformClick()
+        Assert.Equal({"Registration", "Auto Login Information Collected", "Auto Login Information Collected", "New Entry"}, Seen)
+
+        ' A selected folder has no auto login of its own
+        Main.TreeView.SelectedNode = Main.TreeView.Nodes(0)
+        Assert.False(Main.ButtonAutoLogin.Visible)
+    End Sub
+
+    <Fact>
     Public Sub ForgetFilePasswordMakesTheNextSaveAsk()
         Start()
         SaveMailList("pw")

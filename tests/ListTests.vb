@@ -102,6 +102,11 @@ Public Class ListTests
         Assert.True(Main.MenuEditEntry.Enabled)
         Assert.Equal("secret", Clipboard.GetText())
         Assert.True(Main.Timer1.Enabled)
+
+        ' An entry that copies an empty password is still added
+        Answer(FillEntry("Bank", "ann", "", CopyPassword:=True))
+        Main.MenuNewEntry.PerformClick()
+        Assert.Equal(2, Entries())
     End Sub
 
     <Fact>
@@ -186,6 +191,24 @@ Public Class ListTests
 
         Assert.Equal("Passwords(Mail)", Texts(Main.TreeView.Nodes))
         Assert.Equal(Path.Combine(Folder, "plain.xml"), ActiveKeyring.sFileLocation)
+    End Sub
+
+    <Fact>
+    Public Sub CancelledSaveDialogsWriteNothing()
+        Start()
+        SaveMailList("pw")
+        Dim List As String = Path.Combine(Folder, "list.xml")
+        Dim Saved As String = File.ReadAllText(List)
+        ' Each save dialog below is cancelled
+        Main.MenuExport.PerformClick()
+        Assert.Equal(Saved, File.ReadAllText(List))
+
+        ' An added entry is saved at once and offers Save As again
+        AddEntry("Bank", "ann", "other")
+        Saved = File.ReadAllText(List)
+        Main.MenuSaveAs.PerformClick()
+        Assert.Equal(Saved, File.ReadAllText(List))
+        Assert.Equal({"Registration", "New Entry", "Save As", "File Password", "Save As", "New Entry", "Save As"}, Seen)
     End Sub
 
     <Fact>

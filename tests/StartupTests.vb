@@ -33,6 +33,16 @@ Public Class StartupTests
         MySettings.Default.Reload()
         Assert.Equal(45, MySettings.Default.TimerInterval)
         Assert.Equal(45000, Main.Timer1.Interval)
+
+        ' The clipboard time goes down to one second, no further
+        Answer(Sub(Dialog)
+                   Dim Options As ActiveKeyring.FormOptions = Dialog
+                   Options.NumericClearClipboardTime.Value = 1
+                   Options.NumericClearClipboardTime.DownButton()
+                   Options.ButtonOK.PerformClick()
+               End Sub)
+        Main.OptionsToolStripMenuItem.PerformClick()
+        Assert.Equal(1000, Main.Timer1.Interval)
     End Sub
 
     <Fact>

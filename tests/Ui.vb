@@ -82,10 +82,10 @@ Public MustInherit Class UiTest
         Main.MenuSaveAs.PerformClick()
     End Sub
 
-    ' Picks a file in the next file dialog, then answers what follows.
+    ' Picks a file in the next file dialog with its Open or Save button, then answers what follows.
     Protected Sub PickFile(ByVal Dialog As FileDialog, ByVal Name As String, ParamArray Answers() As Action(Of Form))
         Dialog.FileName = Path.Combine(Folder, Name)
-        Answer(Press(DialogResult.OK))
+        Answer(Sub(Picker) CType(Picker.AcceptButton, Button).PerformClick())
         Answer(Answers)
     End Sub
 

@@ -70,7 +70,7 @@ Partial Class FormStartup
         Me.MenuTools = New System.Windows.Forms.ToolStripDropDownButton
         Me.MenuClearClipboard = New System.Windows.Forms.ToolStripMenuItem
         Me.MenuExport = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
+        Me.MenuImport = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripSeparator
@@ -494,7 +494,7 @@ Partial Class FormStartup
         'MenuTools
         '
         Me.MenuTools.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.MenuTools.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuClearClipboard, Me.MenuExport, Me.ToolStripMenuItem4, Me.ToolStripMenuItem3, Me.OptionsToolStripMenuItem, Me.ToolStripMenuItem5, Me.RegistrationToolStripMenuItem})
+        Me.MenuTools.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuClearClipboard, Me.MenuExport, Me.MenuImport, Me.ToolStripMenuItem3, Me.OptionsToolStripMenuItem, Me.ToolStripMenuItem5, Me.RegistrationToolStripMenuItem})
         Me.MenuTools.Image = CType(resources.GetObject("MenuTools.Image"), System.Drawing.Image)
         Me.MenuTools.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.MenuTools.Name = "MenuTools"
@@ -513,11 +513,11 @@ Partial Class FormStartup
         Me.MenuExport.Size = New System.Drawing.Size(184, 22)
         Me.MenuExport.Text = "E&xport Password File"
         '
-        'ToolStripMenuItem4
+        'MenuImport
         '
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(184, 22)
-        Me.ToolStripMenuItem4.Text = "&Import Password File"
+        Me.MenuImport.Name = "MenuImport"
+        Me.MenuImport.Size = New System.Drawing.Size(184, 22)
+        Me.MenuImport.Text = "&Import Password File"
         '
         'ToolStripMenuItem3
         '
@@ -684,7 +684,7 @@ Partial Class FormStartup
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AddEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DeleteEntryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuImport As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ButtonAutoLogin As System.Windows.Forms.Button
     Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents RegistrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -560,7 +560,7 @@ Public Class FormStartup
 
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub MenuImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuImport.Click
 
         If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenFileDialog.FileName.Length > 0 Then

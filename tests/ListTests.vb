@@ -187,7 +187,7 @@ Public Class ListTests
         Answer(Press(DialogResult.Yes))
         Main.MenuNew.PerformClick()
         PickFile(Main.OpenFileDialog, "plain.xml")
-        Main.ToolStripMenuItem4.PerformClick()
+        Main.MenuImport.PerformClick()
 
         Assert.Equal("Passwords(Mail)", Texts(Main.TreeView.Nodes))
         Assert.Equal(Path.Combine(Folder, "plain.xml"), ActiveKeyring.sFileLocation)

@@ -3,7 +3,7 @@ Public Class FormStartup
     Private Sub MenuOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuOpen.Click
         If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' Only a non-empty FileName leads to OpenFile.
-        If OpenFileDialog.FileName.Length > 0 Then OpenFile(OpenFileDialog.FileName.ToString)
+        If OpenFileDialog.FileName.Length > 0 Then OpenFile(OpenFileDialog.FileName)
 
     End Sub
 
@@ -114,7 +114,7 @@ Public Class FormStartup
 
         LinkLabelSite.Links.Clear()
         ' One link spans the whole text, so a click anywhere on the label raises LinkClicked.
-        LinkLabelSite.Links.Add(0, LinkLabelSite.Text.Length, LinkLabelSite.Text.ToString)
+        LinkLabelSite.Links.Add(0, LinkLabelSite.Text.Length, LinkLabelSite.Text)
         ToolTipT.SetToolTip(LinkLabelSite, LinkLabelSite.Text)
 
     End Sub
@@ -511,8 +511,7 @@ Public Class FormStartup
         row.Item("FolderName") = "New Password Folder"
         DS.Tables("Folders").Rows.Add(row)
 
-        Dim MyNode As TreeNode = New TreeNode
-        MyNode = TreeView.Nodes.Add(row.Item("IDFolder"), row.Item("FolderName"), 1, 1)
+        Dim MyNode As TreeNode = TreeView.Nodes.Add(row.Item("IDFolder"), row.Item("FolderName"), 1, 1)
         MyNode.Tag = row.Item("IDFolder")
 
         ' BeginEdit lets the user rename the folder at once, and AfterLabelEdit stores the name.
@@ -564,7 +563,7 @@ Public Class FormStartup
 
         If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenFileDialog.FileName.Length > 0 Then
-            Dim filename As String = OpenFileDialog.FileName.ToString
+            Dim filename As String = OpenFileDialog.FileName
             If filename.Length = 0 Then Exit Sub
             ' The tables are reset before reading. On a read failure or an empty file they are
             ' reset again, so no partial data stays loaded.

@@ -381,14 +381,13 @@ Public Class FormStartup
         Else
             'Updates tag in dataset
             Dim rowselect() As Data.DataRow
-            ' Level 0 nodes are folders and level 1 nodes are entries. Column 1 of each table
-            ' holds the name that is shown.
+            ' Level 0 nodes are folders and level 1 nodes are entries.
             If e.Node.Level = 0 Then
                 rowselect = DS.Tables("Folders").Select("IDFolder = " & e.Node.Tag)
-                rowselect(0).Item(1) = e.Label
+                rowselect(0).Item("FolderName") = e.Label
             ElseIf e.Node.Level = 1 Then
                 rowselect = DS.Tables("PasswordSets").Select("IDPasswordSet = " & e.Node.Tag)
-                rowselect(0).Item(1) = e.Label
+                rowselect(0).Item("Description") = e.Label
             End If
         End If
 

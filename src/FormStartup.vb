@@ -25,16 +25,9 @@ Public Class FormStartup
                 sPassword = CStr(Result)
             End If
 
-            ' FieldEncrypt(True) runs just before the write and FieldEncrypt(False) just after, so
-            ' the in-memory rows go back to their prior form, whether or not the file was written.
-            FieldEncrypt(True)
-            Try
-                DS.WriteXml(SaveFileDialog.FileName)
-            Finally
-                FieldEncrypt(False)
-            End Try
+            WriteFile(SaveFileDialog.FileName)
 
-            ' The file location is recorded only after WriteXml has returned.
+            ' The file location is recorded only after WriteFile has returned.
             sFileLocation = SaveFileDialog.FileName
 
             SaveToggle(False)

@@ -121,9 +121,16 @@ Module ModuleMain
             sPassword = FormPasswordInputTwice.FormResult
         End If
 
+        WriteFile(sFileLocation)
+
+    End Sub
+
+    Public Sub WriteFile(ByVal filename As String)
+
+        'The rows are encrypted only while they are written, and go back to plain text even when the write fails
         FieldEncrypt(True)
         Try
-            DS.WriteXml(sFileLocation)
+            DS.WriteXml(filename)
         Finally
             FieldEncrypt(False)
         End Try
